@@ -24,6 +24,7 @@ Partial Class frmScore
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmScore))
+        Me.components = New System.ComponentModel.Container()
         Me.PanelLed = New System.Windows.Forms.Panel()
         Me.LabelTO = New System.Windows.Forms.Label()
         Me.LabelGameName = New System.Windows.Forms.Label()
@@ -52,6 +53,8 @@ Partial Class frmScore
         Me.RectangleClock = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleForm = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.imgScoreBlue = New System.Windows.Forms.ImageList(Me.components)
+        Me.imgScoreRed = New System.Windows.Forms.ImageList(Me.components)
         Me.PanelLed.SuspendLayout()
         CType(Me.PictureHomeScore2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureHomeScore1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -385,6 +388,20 @@ Partial Class frmScore
         Me.AxWindowsMediaPlayer1.TabIndex = 162
         Me.AxWindowsMediaPlayer1.Visible = False
         '
+        'imgScoreBlue
+        '
+        Me.imgScoreBlue.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
+        Me.imgScoreBlue.ImageSize = New System.Drawing.Size(53, 78)
+        Me.imgScoreBlue.TransparentColor = System.Drawing.Color.Transparent
+        Me.imgScoreBlue.Images.AddStrip(CType(resources.GetObject("imgScoreBlue.Strip"), System.Drawing.Image))
+        '
+        'imgScoreRed
+        '
+        Me.imgScoreRed.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
+        Me.imgScoreRed.ImageSize = New System.Drawing.Size(53, 78)
+        Me.imgScoreRed.TransparentColor = System.Drawing.Color.Transparent
+        Me.imgScoreRed.Images.AddStrip(CType(resources.GetObject("imgScoreRed.Strip"), System.Drawing.Image))
+        '
         'frmScore
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
@@ -443,4 +460,6 @@ Partial Class frmScore
     Friend WithEvents RectangleClock As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents RectangleForm As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents imgScoreBlue As System.Windows.Forms.ImageList
+    Friend WithEvents imgScoreRed As System.Windows.Forms.ImageList
 End Class
